@@ -1,0 +1,41 @@
+Public Class Form1
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEnde.Click
+        Dim x = MsgBox("Programm beenden?", MsgBoxStyle.YesNo)
+        If x = MsgBoxResult.Yes Then
+            End
+        End If
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim x = MsgBox("Copyright 2008-2011 by Musterberatung")
+    End Sub
+
+    Private Sub Berechnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRechnen.Click
+        Dim nenner As Integer
+        Dim zaehler As Integer
+
+        ' 3.8416 is 1.96 squared, the z value for 95%. Text converts with the current culture, so
+        ' "0,5" needs a comma locale. Example: p 0,5 and width 0,03 give 1068.
+        zaehler = (3.8415999999999997 * Stichprobenanteil.Text * (1 - Stichprobenanteil.Text)) / (Intervallbreite.Text ^ 2) + 1
+        ' Finite-population correction; with 20000 this gives 1015. Integer assignment rounds each
+        ' result.
+        nenner = (zaehler / (1 + ((zaehler - 1) / Grundgesamtheit.Text))) + 1
+
+
+        Ergebnis95.Text = nenner
+
+    End Sub
+
+    Private Sub InfoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoToolStripMenuItem1.Click
+        Dim x = MsgBox("Copyright 2008-2011 by Musterberatung")
+    End Sub
+
+    Private Sub EndeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EndeToolStripMenuItem.Click
+        Dim x = MsgBox("Programm beenden?", MsgBoxStyle.YesNo)
+        If x = MsgBoxResult.Yes Then
+            End
+        End If
+    End Sub
+
+
+End Class
