@@ -33,6 +33,12 @@ Public Class Form1Tests
                 form.Intervallbreite.Text = "0,05"
                 form.ButtonRechnen.PerformClick()
                 Assert.Equal("246", form.Ergebnis95.Text)
+
+                ' A zero width overflows and an empty box does not convert: both are reported.
+                For Each width In {"0", ""}
+                    form.Intervallbreite.Text = width
+                    Assert.Equal("OK", PressOnMessageBox(form, "OK", AddressOf form.ButtonRechnen.PerformClick))
+                Next
             End Using
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = culture
