@@ -1,5 +1,5 @@
 Public Class Form1
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEnde.Click
+    Private Sub ButtonEnde_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEnde.Click
         Dim x = MsgBox("Programm beenden?", MsgBoxStyle.YesNo)
         If x = MsgBoxResult.Yes Then
             End
