@@ -1,13 +1,12 @@
 Public Class Form1
     Private Sub ButtonEnde_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEnde.Click
-        Dim x = MsgBox("Programm beenden?", MsgBoxStyle.YesNo)
-        If x = MsgBoxResult.Yes Then
+        If MsgBox("Programm beenden?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             End
         End If
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim x = MsgBox("Copyright 2008-2011 by Musterberatung")
+        MsgBox("Copyright 2008-2011 by Musterberatung")
     End Sub
 
     Private Sub Berechnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRechnen.Click
@@ -32,12 +31,11 @@ Public Class Form1
     End Sub
 
     Private Sub InfoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoToolStripMenuItem1.Click
-        Dim x = MsgBox("Copyright 2008-2011 by Musterberatung")
+        MsgBox("Copyright 2008-2011 by Musterberatung")
     End Sub
 
     Private Sub EndeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EndeToolStripMenuItem.Click
-        Dim x = MsgBox("Programm beenden?", MsgBoxStyle.YesNo)
-        If x = MsgBoxResult.Yes Then
+        If MsgBox("Programm beenden?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             End
         End If
     End Sub
