@@ -13,10 +13,10 @@ Public Class Form1
         Dim nenner As Integer
         Dim zaehler As Integer
 
-        ' 3.8416 is 1.96 squared, the z value for 95%. Text converts with the current culture, so
+        ' 1.96 is the z value for 95%. Text converts with the current culture, so
         ' "0,5" needs a comma locale. Example: p 0,5 and width 0,03 give 1068.
         Try
-            zaehler = (3.8415999999999997 * Stichprobenanteil.Text * (1 - Stichprobenanteil.Text)) / (Intervallbreite.Text ^ 2) + 1
+            zaehler = (1.96 * 1.96 * Stichprobenanteil.Text * (1 - Stichprobenanteil.Text)) / (Intervallbreite.Text ^ 2) + 1
             ' Finite-population correction; with 20000 this gives 1015. Integer assignment rounds each
             ' result.
             nenner = (zaehler / (1 + ((zaehler - 1) / Grundgesamtheit.Text))) + 1
