@@ -36,8 +36,8 @@ Partial Class Form1
         Me.Intervallbreite = New System.Windows.Forms.TextBox
         Me.ButtonRechnen = New System.Windows.Forms.Button
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
+        Me.MenüToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.InfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.InfoToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.EndeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Label7 = New System.Windows.Forms.Label
         Me.Label8 = New System.Windows.Forms.Label
@@ -153,25 +153,25 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InfoToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenüToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(527, 24)
         Me.MenuStrip1.TabIndex = 15
         Me.MenuStrip1.Text = "MenuStrip1"
         '
+        'MenüToolStripMenuItem
+        '
+        Me.MenüToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InfoToolStripMenuItem, Me.EndeToolStripMenuItem})
+        Me.MenüToolStripMenuItem.Name = "MenüToolStripMenuItem"
+        Me.MenüToolStripMenuItem.Size = New System.Drawing.Size(45, 20)
+        Me.MenüToolStripMenuItem.Text = "Menü"
+        '
         'InfoToolStripMenuItem
         '
-        Me.InfoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InfoToolStripMenuItem1, Me.EndeToolStripMenuItem})
         Me.InfoToolStripMenuItem.Name = "InfoToolStripMenuItem"
-        Me.InfoToolStripMenuItem.Size = New System.Drawing.Size(45, 20)
-        Me.InfoToolStripMenuItem.Text = "Menü"
-        '
-        'InfoToolStripMenuItem1
-        '
-        Me.InfoToolStripMenuItem1.Name = "InfoToolStripMenuItem1"
-        Me.InfoToolStripMenuItem1.Size = New System.Drawing.Size(109, 22)
-        Me.InfoToolStripMenuItem1.Text = "Info"
+        Me.InfoToolStripMenuItem.Size = New System.Drawing.Size(109, 22)
+        Me.InfoToolStripMenuItem.Text = "Info"
         '
         'EndeToolStripMenuItem
         '
@@ -268,8 +268,8 @@ Partial Class Form1
     Friend WithEvents Intervallbreite As System.Windows.Forms.TextBox
     Friend WithEvents ButtonRechnen As System.Windows.Forms.Button
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents MenüToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents InfoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EndeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label

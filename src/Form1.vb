@@ -30,7 +30,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub InfoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoToolStripMenuItem1.Click
+    Private Sub InfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoToolStripMenuItem.Click
         MsgBox("Copyright 2008-2011 by Musterberatung")
     End Sub
 

@@ -49,7 +49,7 @@ Public Class Form1Tests
     Public Sub InfoShowsAMessageBoxClosedWithOk()
         Using form As New SampleSizer.Form1()
             form.Show()
-            Assert.Equal("OK", PressOnMessageBox(form, "OK", AddressOf form.InfoToolStripMenuItem1.PerformClick))
+            Assert.Equal("OK", PressOnMessageBox(form, "OK", AddressOf form.InfoToolStripMenuItem.PerformClick))
             Assert.True(form.Visible)
         End Using
     End Sub
